@@ -20,9 +20,9 @@ Public Class frmOptionsDisplay
         txtVer_Cells_Shown.Text = Str(frmBoard.Ver_Shown_Pixels / clsBoard.Ver_Pixels)
         txtHor_Pixels.Text = Str(clsBoard.Hor_Pixels)
         txtVer_Pixels.Text = Str(clsBoard.Ver_Pixels)
-        If frmBoard.Show_All_Cells = Check_State Then
+        If frmBoard_1.Show_All_Cells = Check_State Then
             cbxShowAllCells.CheckState = CheckState.Checked
-        ElseIf frmBoard.Show_All_Cells = Not (Check_State) Then
+        ElseIf frmBoard_1.Show_All_Cells = Not (Check_State) Then
             cbxShowAllCells.CheckState = CheckState.Unchecked
         End If
     End Sub
@@ -43,11 +43,11 @@ Public Class frmOptionsDisplay
         clsBoard.Hor_Pixels = Val(txtHor_Pixels.Text)
         clsBoard.Ver_Pixels = Val(txtVer_Pixels.Text)
         If cbxShowAllCells.CheckState = CheckState.Checked Then
-            frmBoard.Show_All_Cells = True
+            frmBoard_1.Show_All_Cells = True
         ElseIf cbxShowAllCells.CheckState = CheckState.Unchecked Then
-            frmBoard.Show_All_Cells = False
+            frmBoard_1.Show_All_Cells = False
         End If
-        frmBoard.DrawForm()
+        frmBoard_1.DrawForm()
     End Sub
 
     Private Sub frmOptionsDisplay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -41,7 +41,7 @@ Public Class frmOptionsStates
         ' The highest neighbour sum is 8 times the highest state, so one box per sum from 0 to 8 *
         ' (Number_States - 1); with 3 states that is sums 0 to 16, 17 boxes.
         For intX = 0 To 8 * (clsStates.Number_States - 1)
-            Text_Next(intX).Text = Str(clsStates.States(TempState, intX))
+            Text_Next(intX).Text = Str(clsStates_1.States(TempState, intX))
         Next
 
     End Sub
@@ -55,11 +55,11 @@ Public Class frmOptionsStates
         Dim intX As Integer
         For intX = 0 To 8 * (clsStates.Number_States - 1)
             ' Val gives 0 for text that does not start with a number, so a blank box saves 0.
-            clsStates.States(TempState, intX) = Val(Text_Next(intX).Text)
+            clsStates_1.States(TempState, intX) = Val(Text_Next(intX).Text)
         Next
 
         ' Runs once, after every sum for this state has been written.
-        clsStates.Validate_States()
+        clsStates_1.Validate_States()
 
     End Sub
 

@@ -47,8 +47,8 @@ Public Class frmOptionsTime
 
         bolShowEach = cbxShowEach.Checked
 
-        frmBoard.Board1.Time_Step(intTimeSteps, bolShowEach)
-        frmBoard.Board1.DrawBoard()
+        frmBoard_1.Board1.Time_Step(intTimeSteps, bolShowEach)
+        frmBoard_1.Board1.DrawBoard()
 
         lblDisplayTimeSteps.Text = Str(Time_Steps_Passed)
 
