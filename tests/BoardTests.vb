@@ -2,11 +2,7 @@
 ''' The main window: its start, cell clicks, Board > New Board and File > Quit.
 ''' </summary>
 Public Class BoardTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        AppQuit()
-    End Sub
+    Inherits ProgramTest
 
     <Fact>
     Public Sub StartShowsA25By25BoardOfState0Cells()
