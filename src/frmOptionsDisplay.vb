@@ -68,8 +68,8 @@ Public Class frmOptionsDisplay
 
     Private Sub frmOptionsDisplay_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         Me.Dispose()
-        ' Clears the default instance so later use builds a new form.
-        My.Forms.frmOptionsDisplay = Nothing
+        ' Clears the shared variable so that Options > Display builds a new form.
+        frmOptionsDisplay_1 = Nothing
     End Sub
 
 End Class
