@@ -29,7 +29,7 @@ Public Class clsCell
         End Get
         Set(ByVal Value As Integer)
             If Value < 0 Then
-                Value = 0
+                Cell_State = 0
             ElseIf Value > clsStates.Number_States - 1 Then
                 Cell_State = clsStates.Number_States - 1
             Else
@@ -181,7 +181,7 @@ Public Class clsCell
             Pict.BackColor = ColorArray(State Mod 10)
             Pict.ForeColor = clrBlack
             Pict.Text = Str(State)
-            Pict.ImageAlign = ContentAlignment.MiddleCenter
+            Pict.TextAlign = ContentAlignment.MiddleCenter
         Else
             Draw_Black()
         End If

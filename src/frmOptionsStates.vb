@@ -33,7 +33,7 @@ Public Class frmOptionsStates
 
     Public Sub Show_States(ByVal TempState As Integer)
 
-        If TempState < 0 Or TempState > clsStates.Number_States Then
+        If TempState < 0 Or TempState >= clsStates.Number_States Then
             Return
         End If
 
@@ -48,7 +48,7 @@ Public Class frmOptionsStates
 
     Public Sub Save_States(ByVal TempState As Integer)
 
-        If TempState < 0 Or TempState > clsStates.Number_States Then
+        If TempState < 0 Or TempState >= clsStates.Number_States Then
             Return
         End If
 
