@@ -107,7 +107,7 @@ Public Class frmBoard
         ' This clears every child control on the form, not only the cell pictures.
         Controls.Clear()
     End Sub
-    Public Sub Attatch_Cells()
+    Public Sub Attach_Cells()
         Dim x, y As Integer
         ' Loops over the Shared board size, which must match the array Board1.Init_B just built.
         For x = 0 To clsBoard.Hor_Cells - 1
@@ -123,7 +123,7 @@ Public Class frmBoard
     Public Sub Init_Board(Optional ByVal HC As Integer = -10, Optional ByVal VC As Integer = -10)
         Remove_Cells()
         Board1.Init_B(HC, VC)
-        Attatch_Cells()
+        Attach_Cells()
         DrawForm()
         ' A fresh board restarts the step count.
         frmOptionsTime.Time_Steps_Passed = 0

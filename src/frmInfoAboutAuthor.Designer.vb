@@ -21,12 +21,12 @@ Partial Class frmInfoAboutAuthor
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
     Friend WithEvents btnOK As System.Windows.Forms.Button
-    Friend WithEvents lblLable1 As System.Windows.Forms.Label
+    Friend WithEvents lblLabel1 As System.Windows.Forms.Label
     Friend WithEvents lblWebPage As System.Windows.Forms.Label
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmInfoAboutAuthor))
         Me.lblWebPage = New System.Windows.Forms.Label()
-        Me.lblLable1 = New System.Windows.Forms.Label()
+        Me.lblLabel1 = New System.Windows.Forms.Label()
         Me.btnOK = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -38,13 +38,13 @@ Partial Class frmInfoAboutAuthor
         Me.lblWebPage.TabIndex = 3
         Me.lblWebPage.Text = "www.author-site.example"
         '
-        'lblLable1
+        'lblLabel1
         '
-        Me.lblLable1.Location = New System.Drawing.Point(8, 8)
-        Me.lblLable1.Name = "lblLable1"
-        Me.lblLable1.Size = New System.Drawing.Size(240, 32)
-        Me.lblLable1.TabIndex = 2
-        Me.lblLable1.Text = "To find out about the author (Sam Doe) you can visit the website:"
+        Me.lblLabel1.Location = New System.Drawing.Point(8, 8)
+        Me.lblLabel1.Name = "lblLabel1"
+        Me.lblLabel1.Size = New System.Drawing.Size(240, 32)
+        Me.lblLabel1.TabIndex = 2
+        Me.lblLabel1.Text = "To find out about the author (Sam Doe) you can visit the website:"
         '
         'btnOK
         '
@@ -59,7 +59,7 @@ Partial Class frmInfoAboutAuthor
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(304, 62)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnOK, Me.lblWebPage, Me.lblLable1})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnOK, Me.lblWebPage, Me.lblLabel1})
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmInfoAboutAuthor"
         Me.Text = "About Author"

@@ -18,7 +18,7 @@ Partial Class frmInfoAboutLordavan
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents btnOK As System.Windows.Forms.Button
-    Friend WithEvents lblLable1 As System.Windows.Forms.Label
+    Friend WithEvents lblLabel1 As System.Windows.Forms.Label
     Friend WithEvents lblLabel2 As System.Windows.Forms.Label
     Friend WithEvents lblEMailAddress As System.Windows.Forms.Label
     Friend WithEvents picLordavan As System.Windows.Forms.PictureBox
@@ -28,7 +28,7 @@ Partial Class frmInfoAboutLordavan
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.picLordavan = New System.Windows.Forms.PictureBox()
-        Me.lblLable1 = New System.Windows.Forms.Label()
+        Me.lblLabel1 = New System.Windows.Forms.Label()
         Me.lblLabel2 = New System.Windows.Forms.Label()
         Me.lblWebPage = New System.Windows.Forms.Label()
         Me.lblEMailAddress = New System.Windows.Forms.Label()
@@ -44,13 +44,13 @@ Partial Class frmInfoAboutLordavan
         Me.picLordavan.TabIndex = 0
         Me.picLordavan.TabStop = False
         '
-        'lblLable1
+        'lblLabel1
         '
-        Me.lblLable1.Location = New System.Drawing.Point(80, 8)
-        Me.lblLable1.Name = "lblLable1"
-        Me.lblLable1.Size = New System.Drawing.Size(152, 32)
-        Me.lblLable1.TabIndex = 1
-        Me.lblLable1.Text = "To find out about the publisher you can visit:"
+        Me.lblLabel1.Location = New System.Drawing.Point(80, 8)
+        Me.lblLabel1.Name = "lblLabel1"
+        Me.lblLabel1.Size = New System.Drawing.Size(152, 32)
+        Me.lblLabel1.TabIndex = 1
+        Me.lblLabel1.Text = "To find out about the publisher you can visit:"
         '
         'lblLabel2
         '
@@ -88,7 +88,7 @@ Partial Class frmInfoAboutLordavan
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(304, 96)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnOK, Me.lblEMailAddress, Me.lblWebPage, Me.lblLabel2, Me.lblLable1, Me.picLordavan})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnOK, Me.lblEMailAddress, Me.lblWebPage, Me.lblLabel2, Me.lblLabel1, Me.picLordavan})
         Me.Name = "frmInfoAboutLordavan"
         Me.Text = "About Lordavan"
         Me.ResumeLayout(False)

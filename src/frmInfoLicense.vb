@@ -12,7 +12,7 @@ Public Class frmInfoLicense
         Me.Hide()
     End Sub
 
-    Private Sub frmLicense_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInfoLicense_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -73,7 +73,7 @@ Partial Public Class frmOptionsBoard
     Me.Hide()
   End Sub
 
-  Private Sub btnNewBaord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewBoard.Click
+  Private Sub btnNewBoard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewBoard.Click
     ' Val and CInt accept any text, so "12.5" becomes 12. A size of 0 is not rejected here.
     clsBoard.Hor_Cells = CInt(Val(txtHor_Cells.Text))
     clsBoard.Ver_Cells = CInt(Val(txtVer_Cells.Text))

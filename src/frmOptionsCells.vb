@@ -22,11 +22,11 @@ Public Class frmOptionsCells
         intState = 0
         ' Add States to ComboBox
         cbxStates.Items.Clear()
-        Dim lupo1
-        For lupo1 = 0 To clsStates.Number_States - 1
+        Dim i
+        For i = 0 To clsStates.Number_States - 1
             ' Str puts a leading space before non-negative numbers, so 3 shows as " 3"; Val in the
             ' selection handler skips it.
-            cbxStates.Items.Add(Str(lupo1))
+            cbxStates.Items.Add(Str(i))
         Next
         cbxStates.Text = "0"
     End Sub
@@ -41,10 +41,10 @@ Public Class frmOptionsCells
     End Sub
     Sub All_State(ByVal temp As Integer)
         ' make the state user chose for all
-        Dim lupo1, lupo2 As Integer
-        For lupo1 = 0 To clsBoard.Hor_Cells - 1
-            For lupo2 = 0 To clsBoard.Ver_Cells - 1
-                frmBoard_1.Board1.Board(lupo1, lupo2).State = temp
+        Dim i, j As Integer
+        For i = 0 To clsBoard.Hor_Cells - 1
+            For j = 0 To clsBoard.Ver_Cells - 1
+                frmBoard_1.Board1.Board(i, j).State = temp
             Next
         Next
         frmBoard_1.Board1.DrawBoard()
@@ -54,7 +54,7 @@ Public Class frmOptionsCells
     ''' </summary>
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
 
-        Dim lupo1, lupo2 As Integer
+        Dim i, j As Integer
 
         ' Apply Selected Pattern and State to Array if Agreed Upon
 
@@ -69,12 +69,12 @@ Public Class frmOptionsCells
             Percent_Rand_Blocks = Val((txtPercent.Text))
 
             ' Place Randomly the color
-            For lupo1 = 0 To clsBoard.Hor_Cells - 1
-                For lupo2 = 0 To clsBoard.Ver_Cells - 1
+            For i = 0 To clsBoard.Hor_Cells - 1
+                For j = 0 To clsBoard.Ver_Cells - 1
                     ' 100 * NextDouble lies in [0, 100), so 0 percent never places the state and
                     ' 100 always does; at 50 each cell is changed about half the time.
                     If 100 * RandNum.NextDouble < Percent_Rand_Blocks Then
-                        frmBoard_1.Board1.Board(lupo1, lupo2).State = intState
+                        frmBoard_1.Board1.Board(i, j).State = intState
                     Else
                     End If
                 Next
@@ -82,10 +82,10 @@ Public Class frmOptionsCells
             frmBoard_1.Board1.DrawBoard()
 
         ElseIf cbxPattern.SelectedItem = "Cycle" Then
-            For lupo1 = 0 To clsBoard.Hor_Cells - 1
-                For lupo2 = 0 To clsBoard.Ver_Cells - 1
+            For i = 0 To clsBoard.Hor_Cells - 1
+                For j = 0 To clsBoard.Ver_Cells - 1
                     ' Cycle wraps with Mod, so with 3 states a cell in state 2 goes back to 0.
-                    frmBoard_1.Board1.Board(lupo1, lupo2).State = (frmBoard_1.Board1.Board(lupo1, lupo2).State + 1) Mod clsStates.Number_States
+                    frmBoard_1.Board1.Board(i, j).State = (frmBoard_1.Board1.Board(i, j).State + 1) Mod clsStates.Number_States
                 Next
             Next
             frmBoard_1.Board1.DrawBoard()

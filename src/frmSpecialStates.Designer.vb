@@ -17,7 +17,7 @@ Partial Class frmSpecialStates
     Friend WithEvents lblNote1 As System.Windows.Forms.Label
     Friend WithEvents cbxStates As System.Windows.Forms.ComboBox
     Friend WithEvents lblNote2 As System.Windows.Forms.Label
-    Friend WithEvents brnApply As System.Windows.Forms.Button
+    Friend WithEvents btnApply As System.Windows.Forms.Button
 
     ' NOTE: The following procedure is required by the Windows Form Designer
     ' It can be modified using the Windows Form Designer.
@@ -27,7 +27,7 @@ Partial Class frmSpecialStates
         Me.cbxStates = New System.Windows.Forms.ComboBox
         Me.lblNote1 = New System.Windows.Forms.Label
         Me.lblNote2 = New System.Windows.Forms.Label
-        Me.brnApply = New System.Windows.Forms.Button
+        Me.btnApply = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'cbxStates
@@ -55,19 +55,19 @@ Partial Class frmSpecialStates
         Me.lblNote2.TabIndex = 2
         Me.lblNote2.Text = "(): Doesn't change the states"
         '
-        'brnApply
+        'btnApply
         '
-        Me.brnApply.Location = New System.Drawing.Point(112, 8)
-        Me.brnApply.Name = "brnApply"
-        Me.brnApply.Size = New System.Drawing.Size(48, 24)
-        Me.brnApply.TabIndex = 3
-        Me.brnApply.Text = "Apply"
+        Me.btnApply.Location = New System.Drawing.Point(112, 8)
+        Me.btnApply.Name = "btnApply"
+        Me.btnApply.Size = New System.Drawing.Size(48, 24)
+        Me.btnApply.TabIndex = 3
+        Me.btnApply.Text = "Apply"
         '
         'frmSpecialStates
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(168, 78)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.brnApply, Me.lblNote2, Me.lblNote1, Me.cbxStates})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnApply, Me.lblNote2, Me.lblNote1, Me.cbxStates})
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmSpecialStates"
         Me.Text = "Special States"

@@ -11,7 +11,7 @@ Public Class frmSpecialStates
 
     End Sub
 
-    Private Sub brnApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles brnApply.Click
+    Private Sub btnApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnApply.Click
         Dim i, j, Temp As Integer
 
         ' These strings must match the designer's combo items exactly.

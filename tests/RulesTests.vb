@@ -6,7 +6,7 @@ Public Class RulesTests
 
     Private Sub ApplySpecial(ByVal Rules As String)
         frmSpecialStates_1.cbxStates.SelectedItem = Rules
-        frmSpecialStates_1.brnApply.PerformClick()
+        frmSpecialStates_1.btnApply.PerformClick()
     End Sub
 
     Private Function StartWithLife() As frmBoard
