@@ -166,8 +166,6 @@ Public Class clsBoard
         'Inputs:  Board(H, V) - cell.state, cell.block, board(h,v).sum_surrounding()
         '         TempBoard   - cell.state, cell.block
         'Outputs: TempBoard   - cell.block, cell.state
-        Hor_Cells = Hor_Cells
-        Ver_Cells = Ver_Cells
         ' Rebuilding here keeps Temp_Board the same size as the current shared size.
         Temp_Board.Init_B()
         Dim h, v As Integer

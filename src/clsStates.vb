@@ -38,9 +38,9 @@ Public Class clsStates
         For i = 0 To Number_States - 1
             For j = 0 To 8 * (Number_States - 1)
                 If States(i, j) > Number_States - 1 Then
-                    States(i, j) = CInt(Number_States - 1)
+                    States(i, j) = Number_States - 1
                 ElseIf States(i, j) < 0 Then
-                    States(i, j) = CInt(0)
+                    States(i, j) = 0
                 End If
             Next
         Next

@@ -36,10 +36,8 @@ Partial Public Class frmOptionsBoard
   End Sub
 
   Public Shared Function myIsVisible() As Boolean
-    Dim tempvar As Boolean = True
-
     If Not IsNothing(frmOptionsBoard_1) Then
-      If frmOptionsBoard_1.Visible = tempvar Then
+      If frmOptionsBoard_1.Visible Then
         myIsVisible = True
       Else
         myIsVisible = False
@@ -106,7 +104,7 @@ Partial Public Class frmOptionsBoard
 
           ' Both sides are Double, so a percent of 25 blocks each cell with a chance of 25 in 100.
           ' A percent of 0 blocks no cell.
-          If (100.0# * RandNum.NextDouble() < (Percent_Rand_Blocks)) Then '#Bug Found, Cannot not be integers else will run math on first get number and give same result - False Percentagers
+          If (100.0# * RandNum.NextDouble() < Percent_Rand_Blocks) Then '#Bug Found, Cannot not be integers else will run math on first get number and give same result - False Percentagers
             frmBoard_1.Board1.Board(i, j).Block = clsCell.Is_Block
           Else
             frmBoard_1.Board1.Board(i, j).Block = clsCell.Is_Not_Block

@@ -66,7 +66,7 @@ Public Class frmOptionsCells
         ElseIf cbxPattern.SelectedItem = "Random" Then
 
             ' Set the Percent to Place The Chosen State
-            Percent_Rand_Blocks = Val((txtPercent.Text))
+            Percent_Rand_Blocks = Val(txtPercent.Text)
 
             ' Place Randomly the color
             For i = 0 To clsBoard.Hor_Cells - 1
@@ -102,7 +102,7 @@ Public Class frmOptionsCells
     ''' </summary>
     Private Sub btnChangeStates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeStates.Click
         ' Make the New Number of States
-        clsStates.Number_States = Val((txtNumStates.Text))
+        clsStates.Number_States = Val(txtNumStates.Text)
         ' Zero the Board.cells
         All_State(0)
         ' re-init the states
