@@ -81,7 +81,7 @@ Public Class clsCell
 
 
     ''' <summary>
-    ''' Values held in Block. DrawPict treats 0 as an open cell.
+    ''' Values held in Block. DrawPict draws an open cell for Is_Not_Block.
     ''' </summary>
     Public Shared Is_Block As Integer = 1
     Public Shared Is_Not_Block As Integer = 0
@@ -130,7 +130,7 @@ Public Class clsCell
         '         the cell can used without it being part of a board
         'Inputs:  none
         'Outputs: All attributes
-        Block = 0
+        Block = Is_Not_Block
         Hor_Pixels = clsBoard.Hor_Pixels
         Ver_Pixels = clsBoard.Ver_Pixels
         Pict = New System.Windows.Forms.Label()
@@ -177,7 +177,7 @@ Public Class clsCell
         Pict.Width = Hor_Pixels
         Pict.Height = Ver_Pixels
         Pict.Visible = True
-        If Block = 0 Then
+        If Block = Is_Not_Block Then
             Pict.BackColor = ColorArray(State Mod 10)
             Pict.ForeColor = clrBlack
             Pict.Text = Str(State)
