@@ -4,7 +4,7 @@ Partial Class frmBoard
     Friend WithEvents mnuF_AllWindows As System.Windows.Forms.MenuItem
     Friend WithEvents mnuO_Display As System.Windows.Forms.MenuItem
     Friend WithEvents mnuO_Time As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.MenuItem
     Friend WithEvents mnuCells As System.Windows.Forms.MenuItem
     Friend WithEvents mnuFile As System.Windows.Forms.MenuItem
     Friend WithEvents sdlgFile As System.Windows.Forms.SaveFileDialog
@@ -55,7 +55,7 @@ Partial Class frmBoard
         Me.mnuCells = New System.Windows.Forms.MenuItem
         Me.mnuC_Cells = New System.Windows.Forms.MenuItem
         Me.mnuC_States = New System.Windows.Forms.MenuItem
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem
+        Me.mnuOptions = New System.Windows.Forms.MenuItem
         Me.mnuO_Time = New System.Windows.Forms.MenuItem
         Me.mnuO_Display = New System.Windows.Forms.MenuItem
         Me.mnuInfo = New System.Windows.Forms.MenuItem
@@ -69,7 +69,7 @@ Partial Class frmBoard
         '
         'MenuBoard
         '
-        Me.MenuBoard.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuBoard, Me.mnuCells, Me.MenuItem3, Me.mnuInfo})
+        Me.MenuBoard.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuBoard, Me.mnuCells, Me.mnuOptions, Me.mnuInfo})
         Me.MenuBoard.RightToLeft = CType(resources.GetObject("MenuBoard.RightToLeft"), System.Windows.Forms.RightToLeft)
         '
         'mnuFile
@@ -174,15 +174,15 @@ Partial Class frmBoard
         Me.mnuC_States.Text = resources.GetString("mnuC_States.Text")
         Me.mnuC_States.Visible = CType(resources.GetObject("mnuC_States.Visible"), Boolean)
         '
-        'MenuItem3
+        'mnuOptions
         '
-        Me.MenuItem3.Enabled = CType(resources.GetObject("MenuItem3.Enabled"), Boolean)
-        Me.MenuItem3.Index = 3
-        Me.MenuItem3.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuO_Time, Me.mnuO_Display})
-        Me.MenuItem3.Shortcut = CType(resources.GetObject("MenuItem3.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem3.ShowShortcut = CType(resources.GetObject("MenuItem3.ShowShortcut"), Boolean)
-        Me.MenuItem3.Text = resources.GetString("MenuItem3.Text")
-        Me.MenuItem3.Visible = CType(resources.GetObject("MenuItem3.Visible"), Boolean)
+        Me.mnuOptions.Enabled = CType(resources.GetObject("mnuOptions.Enabled"), Boolean)
+        Me.mnuOptions.Index = 3
+        Me.mnuOptions.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuO_Time, Me.mnuO_Display})
+        Me.mnuOptions.Shortcut = CType(resources.GetObject("mnuOptions.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.mnuOptions.ShowShortcut = CType(resources.GetObject("mnuOptions.ShowShortcut"), Boolean)
+        Me.mnuOptions.Text = resources.GetString("mnuOptions.Text")
+        Me.mnuOptions.Visible = CType(resources.GetObject("mnuOptions.Visible"), Boolean)
         '
         'mnuO_Time
         '
